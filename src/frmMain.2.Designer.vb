@@ -1,0 +1,52 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents SetupStrip As ToolStripMenuItem
+    Friend WithEvents HelpStrip As ToolStripMenuItem
+    Friend WithEvents DirectionCfgLbl As Label
+    Friend WithEvents DirBackwardRadio As RadioButton
+    Friend WithEvents DirForwardRadio As RadioButton
+    Friend WithEvents RunCurrentIn As TextBox
+    Friend WithEvents RunCurrentTrackBar As TrackBar
+    Friend WithEvents RunCurrentLabel As Label
+    Friend WithEvents NotifyIcon1 As NotifyIcon
+    Friend WithEvents BaseDecelIn As TextBox
+    Friend WithEvents MaxDecelIn As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents SetDecelBtn As Button
+    Friend WithEvents BaseAccelIn As TextBox
+    Friend WithEvents MaxAccelIn As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents SetAccelBtn As Button
+    Friend WithEvents MidSpeedIn As TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents BaseSpeedIn As TextBox
+    Friend WithEvents MaxSpeedIn As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents SetSpeedBtn As Button
+    Friend WithEvents SlewBtn As Button
+    Friend WithEvents HardStopBtn As Button
+    Friend WithEvents SoftStopBtn As Button
+    Friend WithEvents HoldCurrentIn As TextBox
+    Friend WithEvents HoldCurrentTrackBar As TrackBar
+    Friend WithEvents HoldCurrentLabel As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents MotorCurrentCfgLbl As Label
+    Friend WithEvents CurOnRadio As RadioButton
+    Friend WithEvents CurOffRadio As RadioButton
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents HomeBtn As Button
+    Friend WithEvents SoftHomeBtn As Button
+    Friend WithEvents ZeroHomeBtn As Button
+    Friend WithEvents GoNumStepsBtn As Button
+    Friend WithEvents NumStepsIn As TextBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Microstep256Radio As RadioButton
+    Friend WithEvents Microstep128Radio As RadioButton
+    Friend WithEvents Microstep32Radio As RadioButton
+    Friend WithEvents Microstep16Radio As RadioButton
+End Class
