@@ -8,7 +8,7 @@ Partial Public Class FrmMain
     ''' These are 38400 baud, 8 data bits, no parity, 1 stop bit and no handshaking. A read or write
     ''' that takes longer than 200 ms throws TimeoutException. NewLine is CR LF.
     ''' </summary>
-    Dim port As New IO.Ports.SerialPort With {
+    Friend port As New IO.Ports.SerialPort With {
             .PortName = "COM1",
             .BaudRate = 38400,
             .DataBits = 8,
@@ -865,7 +865,7 @@ Partial Public Class FrmMain
         If connected And Not busy Then
             busy = True
             Communication.ClearBuffer(port)
-            startup = False
+            MBC20.startup = False
             VerifyParameters(port)
             busy = False
         End If

@@ -24,7 +24,7 @@ Public Class ProfileRegisterViewer
     ''' </summary>
     Public profileRegister As String = "N/A"
 
-    Public profileSaveStatus As Boolean = False
+    Public Property profileSaveStatus As Boolean = False
 
 #Disable Warning IDE1006 ' Naming Styles
 

@@ -1,0 +1,5 @@
+''' <summary>
+''' Splash shown by Startup.Main before the main window.
+''' </summary>
+Public Class FrmOpening
+End Class
