@@ -5,4 +5,8 @@ Public Class FrmAbout
     Private Sub FrmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
+
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        System.Diagnostics.Process.Start("https://www.motionvendor.example/")
+    End Sub
 End Class

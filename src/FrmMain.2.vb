@@ -8,7 +8,7 @@ Partial Public Class FrmMain
     ''' These are 38400 baud, 8 data bits, no parity, 1 stop bit and no handshaking. A read or write
     ''' that takes longer than 200 ms throws TimeoutException. NewLine is CR LF.
     ''' </summary>
-    Friend port As New IO.Ports.SerialPort With {
+    Friend WithEvents port As New IO.Ports.SerialPort With {
             .PortName = "COM1",
             .BaudRate = 38400,
             .DataBits = 8,
@@ -853,9 +853,6 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
-        System.Diagnostics.Process.Start("https://www.motionvendor.example/")
-    End Sub
 #End Region
 
 #Region "Setup"

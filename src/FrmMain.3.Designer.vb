@@ -7,6 +7,7 @@ Partial Class FrmMain
     Friend WithEvents Microstep1Radio As System.Windows.Forms.RadioButton
     Friend WithEvents MicrostepCfgLbl As System.Windows.Forms.Label
     Friend WithEvents ComPortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MotorParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MBC20SC1UserManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LanletoAutomationWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -213,7 +213,7 @@ Partial Public Class FrmMain
     End Sub
 
     'When information is received from the COM port...
-    Private Sub Port_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs)
+    Private Sub Port_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles port.DataReceived
         ' Unprompted data is only read while busy is False, so a handler that sets busy before
         ' sending and reading gets its reply from its own ReceiveASCII call and not from here.
         If busy = False Then
@@ -232,7 +232,7 @@ Partial Public Class FrmMain
     End Sub
 
     'Open the Motor Parameters Form
-    Private Sub MotorParametersToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MotorParametersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MotorParametersToolStripMenuItem.Click
         ' VB default form instance, so repeated clicks show the same form rather than new ones.
         FrmMotorParameters.Show()
     End Sub
@@ -245,6 +245,8 @@ Partial Public Class FrmMain
 
     'User manual menu item
     Private Sub MBC20SC1UserManualToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MBC20SC1UserManualToolStripMenuItem.Click
+        ' The manual is a plain-text file copied next to the program.
+        System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "UserManual.txt"))
     End Sub
 
     'Enable Autostart radio button
@@ -292,7 +294,7 @@ Partial Public Class FrmMain
             busy = True
 
             ClearBuffer(port)
-            SendASCII(port, "@" & axis & "T1")
+            SendASCII(port, "@" & axis & "EH0")
             PrintLog("Encoder Home on Startup Disabled.")
 
             busy = False

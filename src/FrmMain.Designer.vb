@@ -16,6 +16,7 @@ Partial Class FrmMain
         Me.SelectAxisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DefineAxisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ComPortToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MotorParametersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpStrip = New System.Windows.Forms.ToolStripMenuItem()
         Me.MBC20SC1UserManualToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LanletoAutomationWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -262,7 +263,7 @@ Partial Class FrmMain
         'SetupStrip
         '
         Me.SetupStrip.BackColor = System.Drawing.Color.Gainsboro
-        Me.SetupStrip.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AxisToolStripMenuItem1, Me.ComPortToolStripMenuItem})
+        Me.SetupStrip.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AxisToolStripMenuItem1, Me.ComPortToolStripMenuItem, Me.MotorParametersToolStripMenuItem})
         Me.SetupStrip.ForeColor = System.Drawing.SystemColors.ControlText
         Me.SetupStrip.Name = "SetupStrip"
         Me.SetupStrip.Size = New System.Drawing.Size(49, 20)
@@ -292,6 +293,12 @@ Partial Class FrmMain
         Me.ComPortToolStripMenuItem.Name = "ComPortToolStripMenuItem"
         Me.ComPortToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
         Me.ComPortToolStripMenuItem.Text = "Com Port Settings"
+        '
+        'MotorParametersToolStripMenuItem
+        '
+        Me.MotorParametersToolStripMenuItem.Name = "MotorParametersToolStripMenuItem"
+        Me.MotorParametersToolStripMenuItem.Size = New System.Drawing.Size(170, 22)
+        Me.MotorParametersToolStripMenuItem.Text = "Motor Parameters"
         '
         'HelpStrip
         '

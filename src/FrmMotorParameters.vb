@@ -26,6 +26,7 @@ Public Class FrmMotorParameters
         speedms = CInt(FrmMain.MaxSpeedVal.Text)
         RMSRunCurrent = FrmMain.RunCurrentTrackBar.Value
         microstepDiv = FrmMain.MicrostepVal.Text
+        motorSPR = MBC20.stepsPerRev
 
         SPRIn.Text = motorSPR
         DesSpdustepsIn.Text = speedms
@@ -34,10 +35,13 @@ Public Class FrmMotorParameters
     End Sub
 
     Private Sub CalcVoltageBtn_Click(sender As Object, e As EventArgs) Handles CalcVoltageBtn.Click
+        speedRPM = DesSpdRPMIn.Text
+        coilResistance = CoilResIn.Text
         'Calculating BEMFConst in V.s/rad
         BEMFConst = HoldingTorqueIn.Text / (2 * RMSCurIn.Text)
         speedRads = (speedRPM / 60) * 2 * Math.PI
         BEMFVoltage = speedRads * BEMFConst
+        BEMFIn.Text = BEMFVoltage
 
         'Voltage Calculations
         IRMS = ((RMSRunCurrent + 1) / 32) * (Vfs / (rSense + 0.02)) * (1 / Math.Sqrt(2)) 'Calclate the RMS running current in Amps
