@@ -4,6 +4,18 @@
 Public Class RuleTests
 
     <Fact>
+    Public Sub ConnectToAMissingPortLogsTheFailureAndStaysDisconnected()
+        OnUi(Sub()
+                 Window.DisconnectBtn.PerformClick()
+                 Window.port.PortName = "/dev/ttyUSB9"
+                 Window.ConnectBtn.PerformClick()
+                 Assert.StartsWith("Failed to connect to /dev/ttyUSB9", LastLog())
+                 Assert.False(connected)
+                 Assert.Equal("Disconnected", Window.ConnectionStatus.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LogMarksOnlyAGapOfMoreThan15Seconds()
         OnUi(Sub()
                  PrintLog("first")
