@@ -174,6 +174,7 @@ Public Class JobTests
                  Window.MicrostepVal.Text = ""
                  Window.VerifyParametersBtn.PerformClick()
                  Assert.Equal({"16", "Off", "CCW"}, {Window.MicrostepVal.Text, Window.MotorCurrentVal.Text, Window.DirectionVal.Text})
+                 Assert.True(Window.Microstep16Radio.Checked)
                  Window.CurOnRadio.Checked = True
                  Window.DirForwardRadio.Checked = True
                  Window.VerifyParametersBtn.PerformClick()
