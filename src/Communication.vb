@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-
 ''' <summary>
 ''' Serial line helpers shared by every form. Each command is one line ending in the port's
 ''' NewLine (CR LF), and each reply is one such line.

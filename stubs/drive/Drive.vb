@@ -2,7 +2,6 @@
 ' MBC20WIN's own code to run through every job. It reads "@<address><command>" lines on stdin,
 ' answers only the queries that the program reads, on stdout, and logs each received line on
 ' stderr. start-drive.sh puts it behind a pty with socat.
-Imports System.Collections.Generic
 
 Module Drive
 

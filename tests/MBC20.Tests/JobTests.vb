@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' One test for each job in shared/JOBS.md, through the program's own window and the stand-in drive.
 ''' </summary>

@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Starts the program as Startup.Main does, on a thread of its own, and runs each test's steps on
 ''' that thread, where its default form instances live. The stand-in drive (stubs/start-drive.sh)
