@@ -8,7 +8,9 @@ Module Startup
         Dim openingFrm As New FrmOpening
         openingFrm.Show()
         ' Paint the splash now; no message loop runs until Application.Run.
+        ' DoEvents handles its paint messages: under Mono, Refresh alone paints nothing.
         openingFrm.Refresh()
+        Application.DoEvents()
 
         Thread.Sleep(2000)
         openingFrm.Close()
