@@ -374,6 +374,9 @@ Module MBC20
                     End If
                 End If
                 For i As Integer = 0 To 2
+                    ' A "_" reply (nothing programmed) keeps these, not the previous profile's text.
+                    profileType = "N/A"
+                    profileCom = "saved."
                     ' SP selects profile i on the drive, so the VP query that follows reads that
                     ' profile. The SP reply is read and dropped only to keep replies paired with
                     ' requests.

@@ -103,6 +103,12 @@ Public Class RuleTests
                  Assert.Equal({"Z-50", "Set Position to", "-50", "(Absolute)"}, shown(Window.ProfileRegisterViewer1))
                  Assert.Equal({".0", " ", "No command", "saved."}, shown(Window.ProfileRegisterViewer2))
                  Assert.Equal({"S", "2"}, {Window.CmdTypeLbl.Text, Window.CmdParamLbl.Text})
+                 ' Profile 1 reset to nothing programmed ("_") is read after the programmed Profile 0.
+                 Window.P1SelectBtn.PerformClick()
+                 AnswerNextMessageBox("Yes")
+                 Window.ResetDefaultBtn.PerformClick()
+                 Window.VerifyParametersBtn.PerformClick()
+                 Assert.Equal({"_", "N/A", "", "saved."}, shown(Window.ProfileRegisterViewer1))
              End Sub)
     End Sub
 
