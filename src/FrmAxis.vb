@@ -1,8 +1,10 @@
 Public Class FrmAxis
     ''' <summary>
-    ''' Only records the selection locally; nothing goes to the unit.
+    ''' Only records the selection locally; nothing goes to the unit. Text that isn't one or two
+    ''' digits changes nothing.
     ''' </summary>
     Private Sub ConfirmAxisBtn_Click(sender As Object, e As EventArgs) Handles ConfirmAxisBtn.Click
+        If Not (AxisTextbox.Text Like "#" Or AxisTextbox.Text Like "##") Then Exit Sub
         FrmMain.AxisStatus.Text = "Axis: " & AxisTextbox.Text
         MBC20.axis = AxisTextbox.Text
         MBC20.PrintLog("Selected Address " & AxisTextbox.Text)

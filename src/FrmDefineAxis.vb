@@ -21,6 +21,8 @@ Public Class FrmDefineAxis
 
     Private Sub ConfirmDefAxisBtn_Click(sender As Object, e As EventArgs) Handles ConfirmDefAxisBtn.Click
         ' Sent to the current address before MBC20.axis changes; axis 3 and text 12 give "@3~12".
+        ' Empty or pasted text that isn't one or two digits sends nothing and keeps the form open.
+        If Not (DefAxisTextbox.Text Like "#" Or DefAxisTextbox.Text Like "##") Then Exit Sub
         mainPort.WriteLine("@" & MBC20.axis & "~" & DefAxisTextbox.Text)
         Thread.Sleep(50)
         FrmMain.AxisStatus.Text = "Axis: " & DefAxisTextbox.Text

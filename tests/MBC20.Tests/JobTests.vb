@@ -83,6 +83,16 @@ Public Class JobTests
                  define.ConfirmDefAxisBtn.PerformClick()
                  Window.VerifyParametersBtn.PerformClick()
                  Assert.Equal("Succesfully Verified Parameters.", LastLog())
+
+                 ' An empty box sends no new address and keeps the one in use.
+                 define = Open(Of FrmDefineAxis)(Window.DefineAxisToolStripMenuItem)
+                 define.DefAxisTextbox.Text = ""
+                 mark = DriveMark()
+                 define.ConfirmDefAxisBtn.PerformClick()
+                 define.CancelDefAxisBtn.PerformClick()
+                 Window.VerifyParametersBtn.PerformClick()
+                 Assert.Equal("Axis: 0", Window.AxisStatus.Text)
+                 Assert.StartsWith("@0V", SentSince(mark).First())
              End Sub)
     End Sub
 
