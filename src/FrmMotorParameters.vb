@@ -22,10 +22,10 @@ Public Class FrmMotorParameters
     End Sub
 
     Private Sub FrmMotorParameters_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        ' CInt throws on non-numeric text.
-        speedms = CInt(FrmMain.MaxSpeedVal.Text)
+        ' Text that isn't a number, such as "N/A" before the drive is read, gives 0.
+        Double.TryParse(FrmMain.MaxSpeedVal.Text, speedms)
         RMSRunCurrent = FrmMain.RunCurrentTrackBar.Value
-        microstepDiv = FrmMain.MicrostepVal.Text
+        Integer.TryParse(FrmMain.MicrostepVal.Text, microstepDiv)
         motorSPR = MBC20.stepsPerRev
 
         SPRIn.Text = motorSPR
@@ -35,23 +35,28 @@ Public Class FrmMotorParameters
     End Sub
 
     Private Sub CalcVoltageBtn_Click(sender As Object, e As EventArgs) Handles CalcVoltageBtn.Click
-        speedRPM = DesSpdRPMIn.Text
-        coilResistance = CoilResIn.Text
-        'Calculating BEMFConst in V.s/rad
-        BEMFConst = HoldingTorqueIn.Text / (2 * RMSCurIn.Text)
-        speedRads = (speedRPM / 60) * 2 * Math.PI
-        BEMFVoltage = speedRads * BEMFConst
-        BEMFIn.Text = BEMFVoltage
+        ' Text that isn't a number, or an RMS current of 0, shows "Invalid Number".
+        Try
+            speedRPM = DesSpdRPMIn.Text
+            coilResistance = CoilResIn.Text
+            'Calculating BEMFConst in V.s/rad
+            BEMFConst = HoldingTorqueIn.Text / (2 * RMSCurIn.Text)
+            speedRads = (speedRPM / 60) * 2 * Math.PI
+            BEMFVoltage = speedRads * BEMFConst
+            BEMFIn.Text = BEMFVoltage
 
-        'Voltage Calculations
-        IRMS = ((RMSRunCurrent + 1) / 32) * (Vfs / (rSense + 0.02)) * (1 / Math.Sqrt(2)) 'Calclate the RMS running current in Amps
-        ' IRMS is turned back to peak before multiplying by coil plus sense resistance.
-        requiredVoltage = CDbl(BEMFVoltage) + CDbl(coilResistance + rSense) * CDbl(IRMS * Math.Sqrt(2))
+            'Voltage Calculations
+            IRMS = ((RMSRunCurrent + 1) / 32) * (Vfs / (rSense + 0.02)) * (1 / Math.Sqrt(2)) 'Calclate the RMS running current in Amps
+            ' IRMS is turned back to peak before multiplying by coil plus sense resistance.
+            requiredVoltage = CDbl(BEMFVoltage) + CDbl(coilResistance + rSense) * CDbl(IRMS * Math.Sqrt(2))
 
-        ReqVoltageIn.Text = requiredVoltage
-        'Microcontroller Speed Calculations
-        speedms = (1 / (speedRPM / 60)) / (motorSPR) / 256 / (1 / fclk)
-        DesSpdustepsIn.Text = speedms
+            ReqVoltageIn.Text = requiredVoltage
+            'Microcontroller Speed Calculations
+            speedms = (1 / (speedRPM / 60)) / (motorSPR) / 256 / (1 / fclk)
+            DesSpdustepsIn.Text = speedms
+        Catch ex As Exception
+            MessageBox.Show("Invalid Number")
+        End Try
     End Sub
 
     Private Sub MotorParamCancelBtn_Click(sender As Object, e As EventArgs) Handles MotorParamCancelBtn.Click

@@ -123,6 +123,16 @@ Public Class JobTests
                  Assert.Equal(7.854, CDbl(calc.BEMFIn.Text), 3)
                  Assert.Equal(9.431, CDbl(calc.ReqVoltageIn.Text), 3)
                  Assert.Equal(25.781, CDbl(calc.DesSpdustepsIn.Text), 3)
+                 calc.HoldingTorqueIn.Text = ""
+                 Dim before = Answered
+                 AnswerNextMessageBox("OK")
+                 calc.CalcVoltageBtn.PerformClick()
+                 Assert.Equal(before + 1, Answered)
+                 calc.Close()
+                 ' Before the drive is read, its labels show "N/A".
+                 Window.MaxSpeedVal.Text = "N/A"
+                 calc = Open(Of FrmMotorParameters)(Window.MotorParametersToolStripMenuItem)
+                 Assert.Equal("0", calc.DesSpdustepsIn.Text)
                  calc.Close()
              End Sub)
     End Sub
