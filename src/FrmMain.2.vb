@@ -363,7 +363,7 @@ Partial Public Class FrmMain
             End If
 
             busy = False
-        Else
+        ElseIf RunCurrentIn.TextLength > 0 Then
             RunCurrentTrackBar.Value = CInt(RunCurrentIn.Text)
         End If
     End Sub
@@ -422,7 +422,7 @@ Partial Public Class FrmMain
             End If
 
             busy = False
-        Else
+        ElseIf HoldCurrentIn.TextLength > 0 Then
             HoldCurrentTrackBar.Value = CInt(HoldCurrentIn.Text)
         End If
     End Sub

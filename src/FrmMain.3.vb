@@ -735,14 +735,15 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub RunCurrentIn_TextChanged(sender As Object, e As EventArgs) Handles RunCurrentIn.TextChanged
-        ' Amps = (setting + 1) * 0.0625, so 0 shows "0.06A" and 15 shows "1.00A". Integer.Parse
-        ' throws when the box is empty or not a whole number, for example right after the text is
-        ' cleared.
-        RunCurrentAmps.Text = CStr(((Integer.Parse(RunCurrentIn.Text) + 1) * 0.0625).ToString("N2")) & "A"
+        ' Amps = (setting + 1) * 0.0625, so 0 shows "0.06A" and 15 shows "1.00A". When the box is
+        ' empty or not a whole number, for example right after the text is cleared, the amps stay.
+        Dim setting As Integer
+        If Integer.TryParse(RunCurrentIn.Text, setting) Then RunCurrentAmps.Text = CStr(((setting + 1) * 0.0625).ToString("N2")) & "A"
     End Sub
     Private Sub HoldCurrentIn_TextChanged(sender As Object, e As EventArgs) Handles HoldCurrentIn.TextChanged
-        ' Same scale as the run current: 7 shows "0.50A".
-        HoldCurrentAmps.Text = CStr(((Integer.Parse(HoldCurrentIn.Text) + 1) * 0.0625).ToString("N2")) & "A"
+        ' Same scale and rule as the run current: 7 shows "0.50A".
+        Dim setting As Integer
+        If Integer.TryParse(HoldCurrentIn.Text, setting) Then HoldCurrentAmps.Text = CStr(((setting + 1) * 0.0625).ToString("N2")) & "A"
     End Sub
 
     'Form overrides dispose to clean up the component list.

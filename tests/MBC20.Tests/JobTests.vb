@@ -168,6 +168,14 @@ Public Class JobTests
                  Assert.Equal("0.50A", Window.HoldCurrentAmps.Text)
                  Assert.Equal(Color.Green, Window.RunCurrentIn.ForeColor)
                  Assert.Equal(Color.Aqua, Window.HoldCurrentIn.ForeColor)
+                 ' A cleared box leaves the amps as they were.
+                 Window.RunCurrentIn.Text = ""
+                 Window.HoldCurrentIn.Text = ""
+                 Assert.Equal({"0.81A", "0.50A"}, {Window.RunCurrentAmps.Text, Window.HoldCurrentAmps.Text})
+                 Window.DisconnectBtn.PerformClick()
+                 Raise(Window.RunCurrentIn, "OnLeave", EventArgs.Empty)
+                 Raise(Window.HoldCurrentIn, "OnLeave", EventArgs.Empty)
+                 Connect()
                  Window.RunCurrentTrackBar.Value = 0
                  Window.HoldCurrentTrackBar.Value = 0
                  Window.VerifyParametersBtn.PerformClick()
