@@ -468,7 +468,8 @@ Module MBC20
                     End If
                 Next
                 'Fetch System Params
-                SendASCII(port, "@" & axis & "SP0")
+                ' The drive goes back to the selected profile, so later commands and reads reach it.
+                SendASCII(port, "@" & axis & "SP" & profileSelected)
                 result = ReceiveASCII(port)
 
                 SendASCII(port, "@" & axis & "VS")

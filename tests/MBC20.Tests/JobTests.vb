@@ -338,6 +338,10 @@ Public Class JobTests
                  Assert.Equal(Color.White, Window.ProfileRegisterViewer1.BackColor)
                  Assert.Equal({"@0SP1", "@0SP2"}, SentSince(mark).Where(Function(l) l.StartsWith("@0SP")))
                  Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                 ' Verify leaves the drive on the selected profile, so the next Verify reads it too.
+                 Window.VerifyParametersBtn.PerformClick()
+                 Window.VerifyParametersBtn.PerformClick()
+                 Assert.Equal(2, profileSelected)
                  Window.P0SelectBtn.PerformClick()
              End Sub)
     End Sub
