@@ -60,11 +60,11 @@ Module MBC20
     End Sub
     'Pause timer function
     Public Sub Pause(ByRef x As Single)
-        ' Timer counts seconds since midnight as a Single. The loop spins until x seconds have
+        ' A Stopwatch does not wrap at midnight as Timer does. The loop spins until x seconds have
         ' passed. It calls DoEvents so the window keeps painting and handling input, which means
         ' other event handlers can run inside the wait.
-        Dim y As Single = CSng(Microsoft.VisualBasic.DateAndTime.Timer)
-        Do While Microsoft.VisualBasic.DateAndTime.Timer - y < x
+        Dim y As Stopwatch = Stopwatch.StartNew()
+        Do While y.Elapsed.TotalSeconds < x
             Application.DoEvents()
         Loop
     End Sub
