@@ -216,9 +216,13 @@ Partial Public Class FrmMain
     Private Sub Port_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles port.DataReceived
         ' Unprompted data is only read while busy is False, so a handler that sets busy before
         ' sending and reading gets its reply from its own ReceiveASCII call and not from here.
+        ' The port raises this on a worker thread; it runs again on the window's own thread.
+        If InvokeRequired Then
+            BeginInvoke(New SerialDataReceivedEventHandler(AddressOf Port_DataReceived), sender, e)
+            Return
+        End If
         If busy = False Then
             'Get the COM port information and place into a variable
-            ClearBuffer(port)
             receivedValue = ReceiveASCII(port)
 
             ' LP is tested before EP, and Substring(2) drops the first two characters as the tag,

@@ -404,10 +404,37 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub LogLinesAreTimestamped()
+    Public Sub LogLinesAreTimestampedAndPositionsPushedByTheDriveAreShown()
         OnUi(Sub()
                  PrintLog("hello")
                  Assert.Matches("^\[\d{1,2}:\d{2}:\d{2}( [AP]M)?\] hello$", LogLines().Last())
+                 ' The drive's program register, read with VP, stands in for a pushed report.
+                 Connect()
+                 SendASCII(Window.port, "@0ILP1234")
+                 SendASCII(Window.port, "@0VP")
+                 For waited = 0 To 40
+                     If Window.port.BytesToRead > 0 Then Exit For
+                     Thread.Sleep(50)
+                 Next
+                 ' Mono never raises DataReceived, so a worker thread raises it as the port would,
+                 ' with cross-thread control access reported as a debugger would.
+                 Dim received = Window.GetType().GetMethod("Port_DataReceived", BindingFlags.Instance Or BindingFlags.NonPublic)
+                 Dim failure As Exception = Nothing
+                 Dim worker As New Thread(Sub()
+                                              Try
+                                                  received.Invoke(Window, {Window.port, Nothing})
+                                              Catch ex As Exception
+                                                  failure = ex
+                                              End Try
+                                          End Sub)
+                 Control.CheckForIllegalCrossThreadCalls = True
+                 worker.Start()
+                 worker.Join()
+                 Control.CheckForIllegalCrossThreadCalls = False
+                 Application.DoEvents()
+                 SendASCII(Window.port, "@0I_")
+                 Assert.Null(failure)
+                 Assert.Equal("1234", Window.PositionVal.Text)
              End Sub)
     End Sub
 End Class
