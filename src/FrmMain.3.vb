@@ -399,6 +399,7 @@ Partial Public Class FrmMain
             Dim cmdEx1 = "N/A"
             Dim cmdEx2 = "No command"
             Dim cmdEx3 = "saved."
+            Dim value As Integer
 
             If ProgramCmdIn.SelectedIndex = 0 Then                  'Null command
                 cmd = "."
@@ -406,24 +407,24 @@ Partial Public Class FrmMain
                 cmdEx2 = "No command"
                 cmdEx3 = "saved."
             ElseIf ProgramCmdIn.SelectedIndex = 1 Then              'Set Travel command
-                ' Integer.Parse throws on empty or non-numeric text and on values outside Int32.
+                ' Text that isn't an Int32, such as "" or "-", fails the range check as well.
                 ' The key filter allows nine characters, so "12345678" is accepted while typing
                 ' but fails this seven-digit limit.
-                If ((Integer.Parse(ProgramParameterIn.Text) >= 0) And (Integer.Parse(ProgramParameterIn.Text) <= 9999999)) Then
+                If Integer.TryParse(ProgramParameterIn.Text, value) AndAlso ((value >= 0) And (value <= 9999999)) Then
                     cmd = "N"
                     cmdEx1 = "Travel"
                     cmdEx2 = ProgramParameterIn.Text
                     cmdEx3 = "steps. (Relative)"
                 End If
             ElseIf ProgramCmdIn.SelectedIndex = 2 Then              'Set Position to command
-                If ((Integer.Parse(ProgramParameterIn.Text) >= -9999999) And (Integer.Parse(ProgramParameterIn.Text) <= 9999999)) Then
+                If Integer.TryParse(ProgramParameterIn.Text, value) AndAlso ((value >= -9999999) And (value <= 9999999)) Then
                     cmd = "P"
                     cmdEx1 = "Travel to position"
                     cmdEx2 = ProgramParameterIn.Text
                     cmdEx3 = "(Absolute)"
                 End If
             ElseIf ProgramCmdIn.SelectedIndex = 3 Then              'Define Position command
-                If ((Integer.Parse(ProgramParameterIn.Text) >= -9999999) And (Integer.Parse(ProgramParameterIn.Text) <= 9999999)) Then
+                If Integer.TryParse(ProgramParameterIn.Text, value) AndAlso ((value >= -9999999) And (value <= 9999999)) Then
                     cmd = "Z"
                     cmdEx1 = "Set Position to"
                     cmdEx2 = ProgramParameterIn.Text

@@ -135,6 +135,7 @@ Public Class RuleTests
                  Dim cases = {New With {.Index = 1, .Value = "12345678", .Sent = "@0I.12345678", .Top = "N/A"},
                               New With {.Index = 1, .Value = "9999999", .Sent = "@0IN9999999", .Top = "Travel"},
                               New With {.Index = 2, .Value = "-9999999", .Sent = "@0IP-9999999", .Top = "Travel to position"},
+                              New With {.Index = 3, .Value = "-", .Sent = "@0I.-", .Top = "N/A"},
                               New With {.Index = 4, .Value = "3", .Sent = "@0I.3", .Top = "N/A"}}
                  For Each c In cases
                      Window.ProgramCmdIn.SelectedIndex = c.Index
