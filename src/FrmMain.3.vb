@@ -368,7 +368,7 @@ Partial Public Class FrmMain
     'Read the position button
     Private Sub ReadPosBtn_Click(sender As Object, e As EventArgs) Handles ReadPosBtn.Click
         If connected = True And busy = False Then
-            Cursor.Current = Cursors.Arrow
+            Cursor.Current = Cursors.WaitCursor
             busy = True
 
             ClearBuffer(port)
@@ -384,7 +384,7 @@ Partial Public Class FrmMain
             EncPositionVal.Text = receivedValue
 
             busy = False
-            Cursor.Current = Cursors.WaitCursor
+            Cursor.Current = Cursors.Arrow
         End If
     End Sub
 
