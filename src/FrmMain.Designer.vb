@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class FrmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -2772,4 +2788,208 @@ Partial Class FrmMain
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents SetupStrip As ToolStripMenuItem
+    Friend WithEvents HelpStrip As ToolStripMenuItem
+    Friend WithEvents DirectionCfgLbl As Label
+    Friend WithEvents DirBackwardRadio As RadioButton
+    Friend WithEvents DirForwardRadio As RadioButton
+    Friend WithEvents RunCurrentIn As TextBox
+    Friend WithEvents RunCurrentTrackBar As TrackBar
+    Friend WithEvents RunCurrentLabel As Label
+    Friend WithEvents NotifyIcon1 As NotifyIcon
+    Friend WithEvents BaseDecelIn As TextBox
+    Friend WithEvents MaxDecelIn As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents SetDecelBtn As Button
+    Friend WithEvents BaseAccelIn As TextBox
+    Friend WithEvents MaxAccelIn As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents SetAccelBtn As Button
+    Friend WithEvents MidSpeedIn As TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents BaseSpeedIn As TextBox
+    Friend WithEvents MaxSpeedIn As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents SetSpeedBtn As Button
+    Friend WithEvents SlewBtn As Button
+    Friend WithEvents HardStopBtn As Button
+    Friend WithEvents SoftStopBtn As Button
+    Friend WithEvents HoldCurrentIn As TextBox
+    Friend WithEvents HoldCurrentTrackBar As TrackBar
+    Friend WithEvents HoldCurrentLabel As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents MotorCurrentCfgLbl As Label
+    Friend WithEvents CurOnRadio As RadioButton
+    Friend WithEvents CurOffRadio As RadioButton
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents HomeBtn As Button
+    Friend WithEvents SoftHomeBtn As Button
+    Friend WithEvents ZeroHomeBtn As Button
+    Friend WithEvents GoNumStepsBtn As Button
+    Friend WithEvents NumStepsIn As TextBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Microstep256Radio As RadioButton
+    Friend WithEvents Microstep128Radio As RadioButton
+    Friend WithEvents Microstep32Radio As RadioButton
+    Friend WithEvents Microstep16Radio As RadioButton
+    Friend WithEvents Microstep8Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents Microstep4Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents Microstep2Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents Microstep1Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents MicrostepCfgLbl As System.Windows.Forms.Label
+    Friend WithEvents ComPortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MotorParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MBC20SC1UserManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanletoAutomationWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToPositionBtn As System.Windows.Forms.Button
+    Friend WithEvents PositionIn As System.Windows.Forms.TextBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents EncAutocorrectCfgLbl As System.Windows.Forms.Label
+    Friend WithEvents EncAutoOnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents EncAutoOffRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents MotorRatioIn As System.Windows.Forms.TextBox
+    Friend WithEvents MotorRatioBtn As System.Windows.Forms.Button
+    Friend WithEvents SlewTip As System.Windows.Forms.ToolTip
+    Friend WithEvents EncRetriesIn As System.Windows.Forms.TextBox
+    Friend WithEvents EncRetriesBtn As System.Windows.Forms.Button
+    Friend WithEvents EncWindowIn As System.Windows.Forms.TextBox
+    Friend WithEvents EncWindowBtn As System.Windows.Forms.Button
+    Friend WithEvents EncDelayIn As System.Windows.Forms.TextBox
+    Friend WithEvents EncDelayBtn As System.Windows.Forms.Button
+    Friend WithEvents SetPositionBtn As System.Windows.Forms.Button
+    Friend WithEvents SetPositionIn As System.Windows.Forms.TextBox
+    Friend WithEvents BaseSpeedLbl As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ConnectionStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents BaseDecelLbl As System.Windows.Forms.Label
+    Friend WithEvents MaxAccelLbl As System.Windows.Forms.Label
+    Friend WithEvents BaseAccelLbl As System.Windows.Forms.Label
+    Friend WithEvents MaxSpeedLbl As System.Windows.Forms.Label
+    Friend WithEvents MidSpeedLbl As System.Windows.Forms.Label
+    Friend WithEvents DeviceIDStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ComPortStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MotorCurrentLbl As System.Windows.Forms.Label
+    Friend WithEvents DirectionLbl As System.Windows.Forms.Label
+    Friend WithEvents CurPosLbl As System.Windows.Forms.Label
+    Friend WithEvents MaxDecelLbl As System.Windows.Forms.Label
+    Friend WithEvents DirectionVal As System.Windows.Forms.Label
+    Friend WithEvents PositionVal As System.Windows.Forms.Label
+    Friend WithEvents MaxDecelerationVal As System.Windows.Forms.Label
+    Friend WithEvents BaseDecelerationVal As System.Windows.Forms.Label
+    Friend WithEvents MaxAccelerationVal As System.Windows.Forms.Label
+    Friend WithEvents BaseAccelerationVal As System.Windows.Forms.Label
+    Friend WithEvents MaxSpeedVal As System.Windows.Forms.Label
+    Friend WithEvents MidSpeedVal As System.Windows.Forms.Label
+    Friend WithEvents BaseSpeedVal As System.Windows.Forms.Label
+    Friend WithEvents MotorCurrentVal As System.Windows.Forms.Label
+    Friend WithEvents EncPositionVal As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents WindowVal As System.Windows.Forms.Label
+    Friend WithEvents RetriesVal As System.Windows.Forms.Label
+    Friend WithEvents MotorRatioVal As System.Windows.Forms.Label
+    Friend WithEvents DelayVal As System.Windows.Forms.Label
+    Friend WithEvents AutoCorrectVal As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents MicrostepVal As Label
+    Friend WithEvents MicrostepLbl As Label
+    Friend WithEvents ConnectBtn As ToolStripMenuItem
+    Friend WithEvents DisconnectBtn As ToolStripMenuItem
+    Friend WithEvents MotorStatusTS As ToolStripStatusLabel
+    Friend WithEvents AxisStatus As ToolStripStatusLabel
+    Friend WithEvents Microstep64Radio As RadioButton
+    Friend WithEvents EncoderResetBtn As Button
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents HomeEncStartupOnRadio As RadioButton
+    Friend WithEvents HomeEncStartupOffRadio As RadioButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents AutostartOnRadio As RadioButton
+    Friend WithEvents AutostartOffRadio As RadioButton
+    Friend WithEvents PositionCheckBox As CheckBox
+    Friend WithEvents RevolutionsIn As TextBox
+    Friend WithEvents GoNumOfRevBtn As Button
+    Friend WithEvents EncHomeCheckBox As CheckBox
+    Friend WithEvents RampBox As GroupBox
+    Friend WithEvents MenuTabControl As TabControl
+    Friend WithEvents ProgramTab As TabPage
+    Friend WithEvents EncoderBox As GroupBox
+    Friend WithEvents AxisToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents SelectAxisToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DefineAxisToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MotorBox As GroupBox
+    Friend WithEvents PositionBox As GroupBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents VerifyParametersBtn As Button
+    Friend WithEvents ResetDefaultBtn As Button
+    Friend WithEvents FactoryResetbtn As Button
+    Friend WithEvents SaveConfigBtn As Button
+    Friend WithEvents OptionsTab As TabPage
+    Friend WithEvents SaveAllBtn As Button
+    Friend WithEvents ProgramBtn As Button
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label10 As Label
+    Friend WithEvents HardRadio As RadioButton
+    Friend WithEvents SoftRadio As RadioButton
+    Friend WithEvents ProgramCmdIn As ComboBox
+    Friend WithEvents ProgramParameterIn As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents CmdParamLbl As Label
+    Friend WithEvents CmdTypeLbl As Label
+    Friend WithEvents CurProLbl As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents P2SelectBtn As Button
+    Friend WithEvents P1SelectBtn As Button
+    Friend WithEvents P0SelectBtn As Button
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents ZeroEncOnRadio As RadioButton
+    Friend WithEvents ZeroEncOffRadio As RadioButton
+    Friend WithEvents ReadPosBtn As Button
+    Friend WithEvents ProfileRegisterViewer2 As ProfileRegisterViewer
+    Friend WithEvents ProfileRegisterViewer1 As ProfileRegisterViewer
+    Friend WithEvents ProfileRegisterViewer0 As ProfileRegisterViewer
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Label15 As Label
+    Friend WithEvents InchesRadio As RadioButton
+    Friend WithEvents MmRadio As RadioButton
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents DistanceBox As TextBox
+    Friend WithEvents StepsPerRevBox As TextBox
+    Friend WithEvents StepsCalcLbl As Label
+    Friend WithEvents LeadPitchBox As TextBox
+    Friend WithEvents Label28 As Label
+    Friend WithEvents EncLinesBox As TextBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents MotorRatioCalcLbl As Label
+    Friend WithEvents DistanceUnit As Label
+    Friend WithEvents LeadPitchUnit As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents LogBox As ListBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents RangeVal As Label
+    Friend WithEvents SetNumOfStepsBtn As Button
+    Friend WithEvents Label31 As Label
+    Friend WithEvents RunCurrentAmps As Label
+    Friend WithEvents HoldCurrentAmps As Label
 End Class

@@ -3,10 +3,6 @@ Imports System.IO.Ports
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    'Shared components for communication
-
-    'Required by the Windows Form Designer
-
     'Reset the Drive to factory default parameters
     Private Sub FactoryResetbtn_Click(sender As Object, e As EventArgs) Handles FactoryResetbtn.Click
         ' Both resets require connected and not busy, and they act only after the user answers
@@ -749,17 +745,5 @@ Partial Public Class FrmMain
         ' Same scale and rule as the run current: 7 shows "0.50A".
         Dim setting As Integer
         If Integer.TryParse(HoldCurrentIn.Text, setting) Then HoldCurrentAmps.Text = CStr(((setting + 1) * 0.0625).ToString("N2")) & "A"
-    End Sub
-
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
     End Sub
 End Class
