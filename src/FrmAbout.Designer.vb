@@ -22,24 +22,24 @@ Partial Class FrmAbout
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.LogoPictureBox = New System.Windows.Forms.PictureBox()
         Me.AddressLbl = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'PictureBox1
+        'LogoPictureBox
         '
-        Me.PictureBox1.BackColor = System.Drawing.SystemColors.Control
-        Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox1.Image = My.Resources.Resources.CompanyLogo
-        Me.PictureBox1.Location = New System.Drawing.Point(15, 12)
-        Me.PictureBox1.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(298, 138)
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox1.TabIndex = 35
-        Me.PictureBox1.TabStop = False
+        Me.LogoPictureBox.BackColor = System.Drawing.SystemColors.Control
+        Me.LogoPictureBox.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.LogoPictureBox.Image = My.Resources.Resources.CompanyLogo
+        Me.LogoPictureBox.Location = New System.Drawing.Point(15, 12)
+        Me.LogoPictureBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.LogoPictureBox.Name = "LogoPictureBox"
+        Me.LogoPictureBox.Size = New System.Drawing.Size(298, 138)
+        Me.LogoPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.LogoPictureBox.TabIndex = 35
+        Me.LogoPictureBox.TabStop = False
         '
         'AddressLbl
         '
@@ -73,16 +73,16 @@ Partial Class FrmAbout
         Me.ClientSize = New System.Drawing.Size(329, 340)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.AddressLbl)
-        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.LogoPictureBox)
         Me.Name = "FrmAbout"
         Me.Text = "About"
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
-    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents LogoPictureBox As PictureBox
     Friend WithEvents AddressLbl As Label
     Friend WithEvents Label1 As Label
 End Class

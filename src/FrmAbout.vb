@@ -6,7 +6,7 @@ Public Class FrmAbout
 
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+    Private Sub LogoPictureBox_Click(sender As Object, e As EventArgs) Handles LogoPictureBox.Click
         System.Diagnostics.Process.Start("https://www.motionvendor.example/")
     End Sub
 End Class

@@ -164,7 +164,7 @@ Partial Class FrmMain
         Me.MotorStatusTS = New System.Windows.Forms.ToolStripStatusLabel()
         Me.RampBox = New System.Windows.Forms.GroupBox()
         Me.MenuTabControl = New System.Windows.Forms.TabControl()
-        Me.OptionsTab = New System.Windows.Forms.TabPage()
+        Me.MenuTab = New System.Windows.Forms.TabPage()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.LogBox = New System.Windows.Forms.ListBox()
         Me.Label27 = New System.Windows.Forms.Label()
@@ -239,7 +239,7 @@ Partial Class FrmMain
         Me.StatusStrip1.SuspendLayout()
         Me.RampBox.SuspendLayout()
         Me.MenuTabControl.SuspendLayout()
-        Me.OptionsTab.SuspendLayout()
+        Me.MenuTab.SuspendLayout()
         Me.ProgramTab.SuspendLayout()
         Me.Panel8.SuspendLayout()
         Me.Panel7.SuspendLayout()
@@ -1894,7 +1894,7 @@ Partial Class FrmMain
         '
         'MenuTabControl
         '
-        Me.MenuTabControl.Controls.Add(Me.OptionsTab)
+        Me.MenuTabControl.Controls.Add(Me.MenuTab)
         Me.MenuTabControl.Controls.Add(Me.ProgramTab)
         Me.MenuTabControl.Location = New System.Drawing.Point(614, 27)
         Me.MenuTabControl.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
@@ -1903,25 +1903,25 @@ Partial Class FrmMain
         Me.MenuTabControl.Size = New System.Drawing.Size(700, 403)
         Me.MenuTabControl.TabIndex = 6
         '
-        'OptionsTab
+        'MenuTab
         '
-        Me.OptionsTab.BackColor = System.Drawing.Color.White
-        Me.OptionsTab.Controls.Add(Me.ResetDefaultBtn)
-        Me.OptionsTab.Controls.Add(Me.FactoryResetbtn)
-        Me.OptionsTab.Controls.Add(Me.Label29)
-        Me.OptionsTab.Controls.Add(Me.LogBox)
-        Me.OptionsTab.Controls.Add(Me.Label27)
-        Me.OptionsTab.Controls.Add(Me.P2SelectBtn)
-        Me.OptionsTab.Controls.Add(Me.P1SelectBtn)
-        Me.OptionsTab.Controls.Add(Me.P0SelectBtn)
-        Me.OptionsTab.Controls.Add(Me.SaveAllBtn)
-        Me.OptionsTab.Controls.Add(Me.VerifyParametersBtn)
-        Me.OptionsTab.Controls.Add(Me.SaveConfigBtn)
-        Me.OptionsTab.Location = New System.Drawing.Point(4, 24)
-        Me.OptionsTab.Name = "OptionsTab"
-        Me.OptionsTab.Size = New System.Drawing.Size(692, 375)
-        Me.OptionsTab.TabIndex = 3
-        Me.OptionsTab.Text = "Menu"
+        Me.MenuTab.BackColor = System.Drawing.Color.White
+        Me.MenuTab.Controls.Add(Me.ResetDefaultBtn)
+        Me.MenuTab.Controls.Add(Me.FactoryResetbtn)
+        Me.MenuTab.Controls.Add(Me.Label29)
+        Me.MenuTab.Controls.Add(Me.LogBox)
+        Me.MenuTab.Controls.Add(Me.Label27)
+        Me.MenuTab.Controls.Add(Me.P2SelectBtn)
+        Me.MenuTab.Controls.Add(Me.P1SelectBtn)
+        Me.MenuTab.Controls.Add(Me.P0SelectBtn)
+        Me.MenuTab.Controls.Add(Me.SaveAllBtn)
+        Me.MenuTab.Controls.Add(Me.VerifyParametersBtn)
+        Me.MenuTab.Controls.Add(Me.SaveConfigBtn)
+        Me.MenuTab.Location = New System.Drawing.Point(4, 24)
+        Me.MenuTab.Name = "MenuTab"
+        Me.MenuTab.Size = New System.Drawing.Size(692, 375)
+        Me.MenuTab.TabIndex = 3
+        Me.MenuTab.Text = "Menu"
         '
         'Label29
         '
@@ -2760,8 +2760,8 @@ Partial Class FrmMain
         Me.RampBox.ResumeLayout(False)
         Me.RampBox.PerformLayout()
         Me.MenuTabControl.ResumeLayout(False)
-        Me.OptionsTab.ResumeLayout(False)
-        Me.OptionsTab.PerformLayout()
+        Me.MenuTab.ResumeLayout(False)
+        Me.MenuTab.PerformLayout()
         Me.ProgramTab.ResumeLayout(False)
         Me.ProgramTab.PerformLayout()
         Me.Panel8.ResumeLayout(False)
@@ -2934,7 +2934,7 @@ Partial Class FrmMain
     Friend WithEvents ResetDefaultBtn As Button
     Friend WithEvents FactoryResetbtn As Button
     Friend WithEvents SaveConfigBtn As Button
-    Friend WithEvents OptionsTab As TabPage
+    Friend WithEvents MenuTab As TabPage
     Friend WithEvents SaveAllBtn As Button
     Friend WithEvents ProgramBtn As Button
     Friend WithEvents Panel5 As Panel

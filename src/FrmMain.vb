@@ -73,7 +73,7 @@ Partial Public Class FrmMain
     ''' This runs on FormClosed, after the form is gone. The port is closed before the application
     ''' exits.
     ''' </summary>
-    Private Sub FrmMain_FormClosing(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub FrmMain_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         port.Close()
         Application.Exit()
     End Sub
@@ -106,10 +106,10 @@ Partial Public Class FrmMain
 
 #Region "User Interface"
     Private Sub IntegerTextInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles BaseSpeedIn.KeyPress, MidSpeedIn.KeyPress, MaxSpeedIn.KeyPress, BaseAccelIn.KeyPress, MaxAccelIn.KeyPress, BaseDecelIn.KeyPress, MaxDecelIn.KeyPress, EncDelayIn.KeyPress, EncWindowIn.KeyPress, EncRetriesIn.KeyPress, StepsPerRevBox.KeyPress, RevolutionsIn.KeyPress, EncLinesBox.KeyPress
-        Dim Val As TextBox = CType(sender, TextBox)
+        Dim box As TextBox = CType(sender, TextBox)
         ' Control keys always pass. A digit is accepted only while the box holds fewer than 10
         ' characters, so at most 10 digits can be typed.
-        If Not Char.IsControl(e.KeyChar) AndAlso Not (Char.IsDigit(e.KeyChar) And Val.TextLength < 10) Then
+        If Not Char.IsControl(e.KeyChar) AndAlso Not (Char.IsDigit(e.KeyChar) And box.TextLength < 10) Then
             e.Handled = True
         End If
     End Sub
@@ -119,9 +119,9 @@ Partial Public Class FrmMain
     ''' cap and no minus sign.
     ''' </summary>
     Private Sub DoubleTextInput_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MotorRatioIn.KeyPress, LeadPitchBox.KeyPress, DistanceBox.KeyPress
-        Dim Val As TextBox = CType(sender, TextBox)
+        Dim box As TextBox = CType(sender, TextBox)
         If Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) Then
-            If e.KeyChar <> "." OrElse Val.Text.Contains(".") Then
+            If e.KeyChar <> "." OrElse box.Text.Contains(".") Then
                 e.Handled = True
             End If
         End If

@@ -59,12 +59,12 @@ Module MBC20
 
     End Sub
     'Pause timer function
-    Public Sub Pause(ByRef x As Single)
-        ' A Stopwatch does not wrap at midnight as Timer does. The loop spins until x seconds have
+    Public Sub Pause(ByRef seconds As Single)
+        ' A Stopwatch does not wrap at midnight as Timer does. The loop spins until the seconds have
         ' passed. It calls DoEvents so the window keeps painting and handling input, which means
         ' other event handlers can run inside the wait.
-        Dim y As Stopwatch = Stopwatch.StartNew()
-        Do While y.Elapsed.TotalSeconds < x
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do While watch.Elapsed.TotalSeconds < seconds
             Application.DoEvents()
         Loop
     End Sub
@@ -81,7 +81,7 @@ Module MBC20
             Dim milestone = "Verified "
             Dim responseValue = ""
             Dim profileCode As String = "_"
-            Dim profileNum As String = "0"
+            Dim profileParameter As String = "0"
             Dim profileType As String = "N/A"
             Dim profileCom As String = "saved."
 
@@ -391,7 +391,7 @@ Module MBC20
                     ' example, "N400" gives code N and parameter 400. An empty reply makes
                     ' Substring throw and ends the read in the Catch.
                     profileCode = result.Substring(0, 1)
-                    profileNum = result.Substring(1)
+                    profileParameter = result.Substring(1)
 
                     If i = profileSelected Then
                         ' The "_" code shows a blank command type and parameter 0 on the main
@@ -401,7 +401,7 @@ Module MBC20
                             FrmMain.CmdParamLbl.Text = "0"
                         Else
                             FrmMain.CmdTypeLbl.Text = profileCode
-                            FrmMain.CmdParamLbl.Text = profileNum
+                            FrmMain.CmdParamLbl.Text = profileParameter
                         End If
                     End If
 
@@ -411,7 +411,7 @@ Module MBC20
                     ' parameters are shown as received.
                     If profileCode = "." Then
                         profileType = " "
-                        profileNum = "No command"
+                        profileParameter = "No command"
                         profileCom = "saved."
                     Else
                         If profileCode = "N" Then
@@ -428,11 +428,11 @@ Module MBC20
                                 Else
                                     If profileCode = "S" Then
                                         profileType = "Move the motor"
-                                        If profileNum = "1" Then
-                                            profileNum = "Clockwise"
+                                        If profileParameter = "1" Then
+                                            profileParameter = "Clockwise"
                                         Else
-                                            If profileNum = "2" Then
-                                                profileNum = "Counter-Clockwise"
+                                            If profileParameter = "2" Then
+                                                profileParameter = "Counter-Clockwise"
                                             End If
                                         End If
                                         profileCom = " "
@@ -445,7 +445,7 @@ Module MBC20
 
                     If i = 0 Then
                         FrmMain.ProfileRegisterViewer0.CmdExTop.Text = profileType
-                        FrmMain.ProfileRegisterViewer0.CmdExMid.Text = profileNum
+                        FrmMain.ProfileRegisterViewer0.CmdExMid.Text = profileParameter
                         FrmMain.ProfileRegisterViewer0.CmdExBot.Text = profileCom
                         ' CmdRegister shows the raw reply, before the code and parameter are
                         ' turned into text.
@@ -453,13 +453,13 @@ Module MBC20
                     Else
                         If i = 1 Then
                             FrmMain.ProfileRegisterViewer1.CmdExTop.Text = profileType
-                            FrmMain.ProfileRegisterViewer1.CmdExMid.Text = profileNum
+                            FrmMain.ProfileRegisterViewer1.CmdExMid.Text = profileParameter
                             FrmMain.ProfileRegisterViewer1.CmdExBot.Text = profileCom
                             FrmMain.ProfileRegisterViewer1.CmdRegister.Text = result
                         Else
                             If i = 2 Then
                                 FrmMain.ProfileRegisterViewer2.CmdExTop.Text = profileType
-                                FrmMain.ProfileRegisterViewer2.CmdExMid.Text = profileNum
+                                FrmMain.ProfileRegisterViewer2.CmdExMid.Text = profileParameter
                                 FrmMain.ProfileRegisterViewer2.CmdExBot.Text = profileCom
                                 FrmMain.ProfileRegisterViewer2.CmdRegister.Text = result
                             End If
@@ -790,7 +790,7 @@ Module MBC20
                 'INITIALIZE PROFILE VIEW HERE
 
                 Dim profileCode As String = "_"
-                Dim profileNum As String = "0"
+                Dim profileParameter As String = "0"
                 Dim profileType As String = "N/A"
                 Dim profileCom As String = "saved."
 
@@ -800,19 +800,19 @@ Module MBC20
                 ' Same reply format as in VerifyParameters: one code character, then the
                 ' parameter. An empty reply throws.
                 profileCode = result.Substring(0, 1)
-                profileNum = result.Substring(1)
+                profileParameter = result.Substring(1)
 
                 If profileCode = "_" Then
                     FrmMain.CmdTypeLbl.Text = " "
                     FrmMain.CmdParamLbl.Text = "0"
                 Else
                     FrmMain.CmdTypeLbl.Text = profileCode
-                    FrmMain.CmdParamLbl.Text = profileNum
+                    FrmMain.CmdParamLbl.Text = profileParameter
                 End If
 
                 If profileCode = "." Then
                     profileType = " "
-                    profileNum = "No command"
+                    profileParameter = "No command"
                     profileCom = "saved."
                 Else
                     If profileCode = "N" Then
@@ -829,11 +829,11 @@ Module MBC20
                             Else
                                 If profileCode = "S" Then
                                     profileType = "Move the motor"
-                                    If profileNum = "1" Then
-                                        profileNum = "Clockwise"
+                                    If profileParameter = "1" Then
+                                        profileParameter = "Clockwise"
                                     Else
-                                        If profileNum = "2" Then
-                                            profileNum = "Counter-Clockwise"
+                                        If profileParameter = "2" Then
+                                            profileParameter = "Counter-Clockwise"
                                         End If
                                     End If
                                     profileCom = " "
@@ -847,17 +847,17 @@ Module MBC20
                 ' the text from the last full read.
                 If profileSelected = 0 Then
                     FrmMain.ProfileRegisterViewer0.CmdExTop.Text = profileType
-                    FrmMain.ProfileRegisterViewer0.CmdExMid.Text = profileNum
+                    FrmMain.ProfileRegisterViewer0.CmdExMid.Text = profileParameter
                     FrmMain.ProfileRegisterViewer0.CmdExBot.Text = profileCom
                 Else
                     If profileSelected = 1 Then
                         FrmMain.ProfileRegisterViewer1.CmdExTop.Text = profileType
-                        FrmMain.ProfileRegisterViewer1.CmdExMid.Text = profileNum
+                        FrmMain.ProfileRegisterViewer1.CmdExMid.Text = profileParameter
                         FrmMain.ProfileRegisterViewer1.CmdExBot.Text = profileCom
                     Else
                         If profileSelected = 2 Then
                             FrmMain.ProfileRegisterViewer2.CmdExTop.Text = profileType
-                            FrmMain.ProfileRegisterViewer2.CmdExMid.Text = profileNum
+                            FrmMain.ProfileRegisterViewer2.CmdExMid.Text = profileParameter
                             FrmMain.ProfileRegisterViewer2.CmdExBot.Text = profileCom
                         End If
                     End If

@@ -101,7 +101,7 @@ Public Class JobTests
         OnUi(Sub()
                  Dim about = Open(Of FrmAbout)(Window.AboutToolStripMenuItem)
                  Assert.True(about.Visible)
-                 Assert.NotNull(about.PictureBox1.Image)
+                 Assert.NotNull(about.LogoPictureBox.Image)
                  about.Close()
              End Sub)
         Assert.True(File.Exists(Path.Combine(Path.GetDirectoryName(GetType(FrmMain).Assembly.Location), "UserManual.txt")))
@@ -337,7 +337,7 @@ Public Class JobTests
                  Assert.Equal("2", Window.CurProLbl.Text)
                  Assert.Equal(Color.White, Window.ProfileRegisterViewer1.BackColor)
                  Assert.Equal({"@0SP1", "@0SP2"}, SentSince(mark).Where(Function(l) l.StartsWith("@0SP")))
-                 Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                 Window.MenuTabControl.SelectedTab = Window.MenuTab
                  ' Verify leaves the drive on the selected profile, so the next Verify reads it too.
                  Window.VerifyParametersBtn.PerformClick()
                  Window.VerifyParametersBtn.PerformClick()
@@ -357,7 +357,7 @@ Public Class JobTests
                  Window.ProgramParameterIn.Text = "500"
                  Window.ProgramBtn.PerformClick()
                  Assert.Equal({"N500", "Travel", "500"}, {Window.ProfileRegisterViewer1.CmdRegister.Text, Window.ProfileRegisterViewer1.CmdExTop.Text, Window.ProfileRegisterViewer1.CmdExMid.Text})
-                 Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                 Window.MenuTabControl.SelectedTab = Window.MenuTab
                  Window.P0SelectBtn.PerformClick()
              End Sub)
     End Sub

@@ -37,7 +37,7 @@ Module Program
             Window.ConnectBtn.PerformClick()
         End If
         axis = "0"
-        Window.MenuTabControl.SelectedTab = Window.OptionsTab
+        Window.MenuTabControl.SelectedTab = Window.MenuTab
     End Sub
 
     ''' <summary>

@@ -85,14 +85,14 @@ Public Class RuleTests
                                  New With {.Profile = Window.P1SelectBtn, .Index = 3, .Value = "-50"},
                                  New With {.Profile = Window.P2SelectBtn, .Index = 0, .Value = "0"}}
                  For Each program In programs
-                     Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                     Window.MenuTabControl.SelectedTab = Window.MenuTab
                      program.Profile.PerformClick()
                      Window.MenuTabControl.SelectedTab = Window.ProgramTab
                      Window.ProgramCmdIn.SelectedIndex = program.Index
                      Window.ProgramParameterIn.Text = program.Value
                      Window.ProgramBtn.PerformClick()
                  Next
-                 Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                 Window.MenuTabControl.SelectedTab = Window.MenuTab
                  Window.P0SelectBtn.PerformClick()
                  For Each viewer In {Window.ProfileRegisterViewer0, Window.ProfileRegisterViewer1, Window.ProfileRegisterViewer2}
                      viewer.CmdExTop.Text = ""
@@ -147,7 +147,7 @@ Public Class RuleTests
                  Next
                  Window.ProgramCmdIn.SelectedIndex = 4
                  Assert.Equal({"S", "Valid Range: 1(CW) - 2(CCW)"}, {Window.CmdTypeLbl.Text, Window.RangeVal.Text})
-                 Window.MenuTabControl.SelectedTab = Window.OptionsTab
+                 Window.MenuTabControl.SelectedTab = Window.MenuTab
              End Sub)
     End Sub
 
