@@ -443,17 +443,17 @@ Partial Public Class FrmMain
             SendASCII(port, "@" & axis & "I" & cmd & ProgramParameterIn.Text)
 
             If profileSelected = 0 Then
-                ProfileRegisterViewer0.CmdExTop.Text = cmdEx1.ToString()
-                ProfileRegisterViewer0.CmdExMid.Text = cmdEx2.ToString()
-                ProfileRegisterViewer0.CmdExBot.Text = cmdEx3.ToString()
+                ProfileRegisterViewer0.CmdExTop.Text = cmdEx1
+                ProfileRegisterViewer0.CmdExMid.Text = cmdEx2
+                ProfileRegisterViewer0.CmdExBot.Text = cmdEx3
             ElseIf profileSelected = 1 Then
-                ProfileRegisterViewer1.CmdExTop.Text = cmdEx1.ToString()
-                ProfileRegisterViewer1.CmdExMid.Text = cmdEx2.ToString()
-                ProfileRegisterViewer1.CmdExBot.Text = cmdEx3.ToString()
+                ProfileRegisterViewer1.CmdExTop.Text = cmdEx1
+                ProfileRegisterViewer1.CmdExMid.Text = cmdEx2
+                ProfileRegisterViewer1.CmdExBot.Text = cmdEx3
             ElseIf profileSelected = 2 Then
-                ProfileRegisterViewer2.CmdExTop.Text = cmdEx1.ToString()
-                ProfileRegisterViewer2.CmdExMid.Text = cmdEx2.ToString()
-                ProfileRegisterViewer2.CmdExBot.Text = cmdEx3.ToString()
+                ProfileRegisterViewer2.CmdExTop.Text = cmdEx1
+                ProfileRegisterViewer2.CmdExMid.Text = cmdEx2
+                ProfileRegisterViewer2.CmdExBot.Text = cmdEx3
             End If
 
             ' The pause gives the drive time to store the command before "VP" reads the program
@@ -464,11 +464,11 @@ Partial Public Class FrmMain
             cmdEx3 = ReceiveASCII(port)
 
             If profileSelected = 0 Then
-                ProfileRegisterViewer0.CmdRegister.Text = cmdEx3.ToString()
+                ProfileRegisterViewer0.CmdRegister.Text = cmdEx3
             ElseIf profileSelected = 1 Then
-                ProfileRegisterViewer1.CmdRegister.Text = cmdEx3.ToString()
+                ProfileRegisterViewer1.CmdRegister.Text = cmdEx3
             ElseIf profileSelected = 2 Then
-                ProfileRegisterViewer2.CmdRegister.Text = cmdEx3.ToString()
+                ProfileRegisterViewer2.CmdRegister.Text = cmdEx3
             End If
 
             MarkSaveState(False)
@@ -506,7 +506,7 @@ Partial Public Class FrmMain
         If connected = True Then
             ' This handler serves both the select button and the viewer's SelectProfile event. The
             ' reply to "SP" is read and discarded so it is not picked up by the next read.
-            SendASCII(port, "@" & axis & "SP" & CStr(ProfileRegisterViewer0.profileNum))
+            SendASCII(port, "@" & axis & "SP" & ProfileRegisterViewer0.profileNum)
             ReceiveASCII(port)
             profileSelected = ProfileRegisterViewer0.profileNum
             CurProLbl.Text = CStr(profileSelected)
@@ -516,7 +516,7 @@ Partial Public Class FrmMain
             ProfileRegisterViewer0.BackColor = Color.LightGreen
             ProfileRegisterViewer1.BackColor = Color.White
             ProfileRegisterViewer2.BackColor = Color.White
-            PrintLog("Selected Profile " & CStr(ProfileRegisterViewer0.profileNum))
+            PrintLog("Selected Profile " & ProfileRegisterViewer0.profileNum)
             ' A 0.2 second pause comes before VerifyProfileParameters queries the newly selected
             ' profile.
             Pause(0.2)
@@ -527,7 +527,7 @@ Partial Public Class FrmMain
     'Set the selected profile in the drive from Profile Register Viewer Select button 1
     Private Sub ProfileRegisterViewer1_SelectProfile(sender As Object, e As EventArgs) Handles P1SelectBtn.Click, ProfileRegisterViewer1.SelectProfile
         If connected = True Then
-            SendASCII(port, "@" & axis & "SP" & CStr(ProfileRegisterViewer1.profileNum))
+            SendASCII(port, "@" & axis & "SP" & ProfileRegisterViewer1.profileNum)
             ReceiveASCII(port)
             profileSelected = ProfileRegisterViewer1.profileNum
             CurProLbl.Text = CStr(profileSelected)
@@ -544,7 +544,7 @@ Partial Public Class FrmMain
             ProgramCmdIn.SelectedIndex = 0
             ProgramParameterIn.Text = 0
 
-            PrintLog("Selected Profile " & CStr(ProfileRegisterViewer1.profileNum))
+            PrintLog("Selected Profile " & ProfileRegisterViewer1.profileNum)
             Pause(0.2)
             VerifyProfileParameters(port)
         End If
@@ -553,7 +553,7 @@ Partial Public Class FrmMain
     'Set the selected profile in the drive from Profile Register Viewer Select button 2
     Private Sub ProfileRegisterViewer2_SelectProfile(sender As Object, e As EventArgs) Handles P2SelectBtn.Click, ProfileRegisterViewer2.SelectProfile
         If connected = True Then
-            SendASCII(port, "@" & axis & "SP" & CStr(ProfileRegisterViewer2.profileNum))
+            SendASCII(port, "@" & axis & "SP" & ProfileRegisterViewer2.profileNum)
             ReceiveASCII(port)
             profileSelected = ProfileRegisterViewer2.profileNum
             CurProLbl.Text = CStr(profileSelected)
@@ -563,7 +563,7 @@ Partial Public Class FrmMain
             ProfileRegisterViewer0.BackColor = Color.White
             ProfileRegisterViewer1.BackColor = Color.White
             ProfileRegisterViewer2.BackColor = Color.LightGreen
-            PrintLog("Selected Profile " & CStr(ProfileRegisterViewer2.profileNum))
+            PrintLog("Selected Profile " & ProfileRegisterViewer2.profileNum)
             Pause(0.2)
             VerifyProfileParameters(port)
         End If
@@ -659,7 +659,7 @@ Partial Public Class FrmMain
                 ' with .5 going to the even neighbour. An overflow is swallowed by the Catch, and
                 ' the label keeps its previous text.
                 stepResult = CInt(distance / (leadpitch / stepsPerRev))                 'Calculate # of steps
-                StepsCalcLbl.Text() = "Steps: " & CStr(stepResult)                      'Set the label
+                StepsCalcLbl.Text() = "Steps: " & stepResult                      'Set the label
             End If
         Catch ex As Exception
         End Try
@@ -671,7 +671,7 @@ Partial Public Class FrmMain
         Try
             If leadpitch <> 0 And stepsPerRev <> 0 Then
                 stepResult = CInt(distance / (leadpitch / stepsPerRev))                 'Calculate # of steps
-                StepsCalcLbl.Text() = "Steps: " & CStr(stepResult)                      'Set the label
+                StepsCalcLbl.Text() = "Steps: " & stepResult                      'Set the label
             End If
         Catch ex As Exception
         End Try
@@ -683,7 +683,7 @@ Partial Public Class FrmMain
         Try
             If leadpitch <> 0 And stepsPerRev <> 0 Then
                 stepResult = CInt(distance / (leadpitch / stepsPerRev))                 'Calculate # of steps
-                StepsCalcLbl.Text() = "Steps: " & CStr(stepResult)                      'Set the label
+                StepsCalcLbl.Text() = "Steps: " & stepResult                      'Set the label
             End If
         Catch ex As Exception
         End Try
@@ -739,11 +739,11 @@ Partial Public Class FrmMain
         ' Amps = (setting + 1) * 0.0625, so 0 shows "0.06A" and 15 shows "1.00A". When the box is
         ' empty or not a whole number, for example right after the text is cleared, the amps stay.
         Dim setting As Integer
-        If Integer.TryParse(RunCurrentIn.Text, setting) Then RunCurrentAmps.Text = CStr(((setting + 1) * 0.0625).ToString("N2")) & "A"
+        If Integer.TryParse(RunCurrentIn.Text, setting) Then RunCurrentAmps.Text = ((setting + 1) * 0.0625).ToString("N2") & "A"
     End Sub
     Private Sub HoldCurrentIn_TextChanged(sender As Object, e As EventArgs) Handles HoldCurrentIn.TextChanged
         ' Same scale and rule as the run current: 7 shows "0.50A".
         Dim setting As Integer
-        If Integer.TryParse(HoldCurrentIn.Text, setting) Then HoldCurrentAmps.Text = CStr(((setting + 1) * 0.0625).ToString("N2")) & "A"
+        If Integer.TryParse(HoldCurrentIn.Text, setting) Then HoldCurrentAmps.Text = ((setting + 1) * 0.0625).ToString("N2") & "A"
     End Sub
 End Class

@@ -9,8 +9,8 @@ Partial Public Class FrmMain
     ''' that takes longer than 200 ms throws TimeoutException. NewLine is CR LF.
     ''' </summary>
     Friend WithEvents port As New IO.Ports.SerialPort With {
-            .PortName = "COM1",
-            .BaudRate = 38400,
+            .PortName = comPort,
+            .BaudRate = baudRate,
             .DataBits = 8,
             .Parity = IO.Ports.Parity.None,
             .StopBits = IO.Ports.StopBits.One,

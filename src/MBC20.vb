@@ -886,7 +886,7 @@ Module MBC20
         If FrmMain.LogBox.Items.Count <> 0 Then
             idleTime = currentTime - savedTime
             If idleTime.TotalSeconds > 15 Then
-                FrmMain.LogBox.Items.Add("-- Idle for " & CStr(CInt(Fix(idleTime.TotalSeconds))) & " Sec --")
+                FrmMain.LogBox.Items.Add("-- Idle for " & CInt(Fix(idleTime.TotalSeconds)) & " Sec --")
             End If
         End If
         Dim logEntry As String = "[" & currentTime.ToLongTimeString() & "] " & logMsg
