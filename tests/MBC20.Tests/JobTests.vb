@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test for each job in shared/JOBS.md, through the program's own window and the stand-in drive.
+''' One test for each job the program offers, through its own window and the stand-in drive.
 ''' </summary>
 Public Class JobTests
 
